@@ -40,7 +40,7 @@ Partial Class FormMain
         Select Case cmbProvincia.SelectedItem
             ' For altitudes up to 200 m a flat value is used; above that it grows with the square
             ' of the altitude. At 500 m this zone gives 1.39 × (1 + (500/728)²) ≈ 2.05.
-            Case "Aosta", "Belluno", " Bergamo", "Biella", "Bolzano", "Brescia", "Como", "Cuneo", "Lecco", "Pordenone", "Sondrio", "Torino", "Trento", "Udine", "Verbania", "Vercelli", "Vicenza"
+            Case "Aosta", "Belluno", "Bergamo", "Biella", "Bolzano", "Brescia", "Como", "Cuneo", "Lecco", "Pordenone", "Sondrio", "Torino", "Trento", "Udine", "Verbania", "Vercelli", "Vicenza"
                 If txbAltitudine.Text > 200 Then
                     caricoNeve = 1.39 * (1 + (txbAltitudine.Text / 728) ^ 2)
                 Else
