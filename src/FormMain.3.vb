@@ -48,7 +48,9 @@ Fine:
         Dim stampato As New Document(PageSize.A4, 36, 36, 36, 36)
         ' step 2:
         ' istanzia uno stream di output verso il quale verrà rivolto il documento
-        Dim writer As PdfWriter = PdfWriter.GetInstance(stampato, New System.IO.FileStream(SaveFileDialog.FileName, IO.FileMode.Create))
+        ' Closing the document flushes this stream but leaves the file open, so it is closed below.
+        Dim uscita As New System.IO.FileStream(SaveFileDialog.FileName, IO.FileMode.Create)
+        Dim writer As PdfWriter = PdfWriter.GetInstance(stampato, uscita)
 
         ' These metadata calls and SetEncryption come before Open, because iTextSharp takes header
         ' metadata and encryption settings only before the document is opened.
@@ -260,6 +262,7 @@ Fine:
 
         ' 10: close the document
         stampato.Close()
+        uscita.Close()
 
     End Sub
 
