@@ -24,17 +24,22 @@ Partial Class FormMain
 
     Private Sub bttStampa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bttStampa.Click
 
-        ' The dialog result is not checked, so Stampa writes to whatever FileName the dialog holds
-        ' at this point.
-        SaveFileDialog.ShowDialog()
+        ' A cancelled dialog prints nothing.
+        If SaveFileDialog.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
 
-        ' Any runtime error inside Stampa jumps to Fine and ends the handler with no message. This
-        ' includes CSng on an empty or non-numeric text box.
+        ' Any runtime error inside Stampa jumps to Fine, which closes the report's file and tells
+        ' the user. This includes CSng on an empty or non-numeric text box.
         On Error GoTo Fine
         Call Stampa()
+        Exit Sub
 
 Fine:
+        If uscita IsNot Nothing Then uscita.Close()
+        MessageBox.Show("Stampa non riuscita: " & Err.Description, "Attenzione!", MessageBoxButtons.OK, MessageBoxIcon.Warning)
     End Sub
+
+    ' The report's file, kept here so that Fine can close it when Stampa stops on an error.
+    Private uscita As System.IO.FileStream
 
     ''' <summary>
     ''' Writes the A4 report to SaveFileDialog.FileName, creating or overwriting that file
@@ -49,7 +54,7 @@ Fine:
         ' step 2:
         ' istanzia uno stream di output verso il quale verrà rivolto il documento
         ' Closing the document flushes this stream but leaves the file open, so it is closed below.
-        Dim uscita As New System.IO.FileStream(SaveFileDialog.FileName, IO.FileMode.Create)
+        uscita = New System.IO.FileStream(SaveFileDialog.FileName, IO.FileMode.Create)
         Dim writer As PdfWriter = PdfWriter.GetInstance(stampato, uscita)
 
         ' These metadata calls and SetEncryption come before Open, because iTextSharp takes header

@@ -95,7 +95,7 @@ Public Class JobTests
                 f.txbOggetto.Text = "Balcone nord"
                 Dim report As String = IO.Path.Combine(IO.Path.GetTempPath(), "sbalzi-report.pdf")
                 f.SaveFileDialog.FileName = report
-                Dialogs(AddressOf f.bttStampa.PerformClick)
+                Dialogs(AddressOf f.bttStampa.PerformClick, accept:=True)
                 Using reader As New iTextSharp.text.pdf.PdfReader(report)
                     Assert.Equal(1, reader.NumberOfPages)
                     Assert.Equal(842.0F, reader.GetPageSize(1).Height, 0)
@@ -105,10 +105,16 @@ Public Class JobTests
                     Next
                 End Using
                 f.chbDati.Checked = False
-                Dialogs(AddressOf f.bttStampa.PerformClick)
+                f.txbAltitudine.Text = ""
+                Assert.StartsWith("Attenzione!|Stampa non riuscita: ", Dialogs(AddressOf f.bttStampa.PerformClick, accept:=True).Last())
+                f.txbAltitudine.Text = "200"
+                Dialogs(AddressOf f.bttStampa.PerformClick, accept:=True)
                 Using reader As New iTextSharp.text.pdf.PdfReader(report)
                     Assert.DoesNotContain("Dati generali", Text.Encoding.ASCII.GetString(reader.GetPageContent(1)))
                 End Using
+                IO.File.Delete(report)
+                Dialogs(AddressOf f.bttStampa.PerformClick)
+                Assert.False(IO.File.Exists(report), "a cancelled dialog wrote the report")
             End Sub)
     End Sub
 

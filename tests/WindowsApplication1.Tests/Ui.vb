@@ -20,8 +20,11 @@ Friend Module Ui
         End Try
     End Sub
 
-    ''' <summary>Runs the action and returns each dialog it opened as "caption|text".</summary>
-    Function Dialogs(action As Action) As List(Of String)
+    ''' <summary>
+    ''' Runs the action and returns each dialog it opened as "caption|text". Each dialog is
+    ''' closed as Cancel, or answered with its accept button when accept is set.
+    ''' </summary>
+    Function Dialogs(action As Action, Optional accept As Boolean = False) As List(Of String)
         Dim seen As New List(Of String)
         Dim timer As New Timer With {.Interval = 100}
         AddHandler timer.Tick,
@@ -30,7 +33,7 @@ Friend Module Ui
                     If TypeOf open Is WindowsApplication1.FormMain Then Continue For
                     Dim text As FieldInfo = open.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                     seen.Add(open.Text & "|" & If(text Is Nothing, "", CStr(text.GetValue(open))))
-                    open.Close()
+                    If accept Then open.BeginInvoke(New Action(AddressOf open.AcceptButton.PerformClick)) Else open.Close()
                 Next
             End Sub
         timer.Start()
