@@ -23,6 +23,10 @@ Partial Class FormMain
         Dim Vrd1, Vrd As Double
         Dim yComp, sigmaC, sigmaS As Double
 
+        ' Any runtime error, such as an empty or non-numeric entry in a text box, jumps to Fine,
+        ' which tells the user and ends the calculation there.
+        On Error GoTo Fine
+
         'Azione permanente strutturale
         txbGmq.Text = numAltezza.Value / 100 * 25 + txbPermanente.Text
         txbGml.Text = txbParapetto.Text
@@ -542,7 +546,10 @@ Partial Class FormMain
         bttStampa.Enabled = True
         bttTensioniAcciaiof.Enabled = True
         bttTensioniAcciaioqp.Enabled = True
+        Exit Sub
 
+Fine:
+        MessageBox.Show("Calcolo non riuscito: " & Err.Description, "Attenzione!", MessageBoxButtons.OK, MessageBoxIcon.Warning)
     End Sub
 
 End Class

@@ -66,6 +66,8 @@ Public Class JobTests
                 Assert.Equal({5.0, 0.2, 4.0, 2.0, 0.8, 0.0}, {f.txbGmq, f.txbGml, f.txbQkmq, f.txbQkml, f.txbQnmq, f.txbQnml}.Select(Function(box) Math.Round(CDbl(box.Text), 2)))
                 Assert.All(f.gpbVerifiche.Controls.OfType(Of TextBox)(), Sub(box) Assert.Equal("0,00", box.Text))
                 Assert.True(f.bttStampa.Enabled And f.bttTensioniAcciaiof.Enabled And f.bttTensioniAcciaioqp.Enabled)
+                f.txbAltitudine.Text = ""
+                Assert.StartsWith("Attenzione!|Calcolo non riuscito: ", Dialogs(AddressOf f.bttCalcola.PerformClick).Single())
             End Sub)
     End Sub
 
