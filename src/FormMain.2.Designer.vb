@@ -1327,7 +1327,7 @@ Partial Class FormMain
         '
         Me.SaveFileDialog.DefaultExt = "pdf"
         Me.SaveFileDialog.FileName = "Documento.pdf"
-        Me.SaveFileDialog.Filter = """File pdf"" (*.pdf)|*.pdf"""
+        Me.SaveFileDialog.Filter = """File pdf"" (*.pdf)|*.pdf"
         '
         'txbTensioneAcciaiof
         '

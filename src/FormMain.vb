@@ -27,6 +27,7 @@ Partial Friend Class FormMain
             e.Graphics.DrawLine(Pens.Black, 4 * Larghezza, 17 * Altezza, 8 * Larghezza, 17 * Altezza)
 
         End If
+        Tratteggio.Dispose()
 
     End Sub
 
@@ -66,13 +67,14 @@ Partial Friend Class FormMain
         End If
         'Disegna le barre
         For i = A To 100 Step CInt(numInterasse.Value)
-            ' Cover plus diameter, divided by 10 to match the scale of numAltezza, sets the top
+            ' The cover, divided by 10 to match the scale of numAltezza, sets the top
             ' bar row in from the upper edge. The ellipse starts at i, so each bar extends to the
             ' right of its position.
-            e.Graphics.DrawEllipse(Pens.Black, i * Larghezza, CSng(50 - (numAltezza.Value / 2) + ((numCopriferro.Value + numDiametro.Value) / 10)) * Altezza, CSng(numDiametro.Value / 10) * Larghezza, CSng(numDiametro.Value / 10) * Altezza)
+            e.Graphics.DrawEllipse(Pens.Black, i * Larghezza, CSng(50 - (numAltezza.Value / 2) + (numCopriferro.Value / 10)) * Altezza, CSng(numDiametro.Value / 10) * Larghezza, CSng(numDiametro.Value / 10) * Altezza)
             ' This mirrors the top row in from the lower edge.
             e.Graphics.DrawEllipse(Pens.Black, i * Larghezza, CSng(50 + (numAltezza.Value / 2) - ((numCopriferro.Value + numDiametro.Value) / 10)) * Altezza, CSng(numDiametro.Value / 10) * Larghezza, CSng(numDiametro.Value / 10) * Altezza)
         Next i
+        Tratteggio.Dispose()
 
 
     End Sub
