@@ -41,7 +41,7 @@ Partial Class FormMain
         Me.bttAltezza = New System.Windows.Forms.Button()
         Me.txbGml = New System.Windows.Forms.TextBox()
         Me.lblQn = New System.Windows.Forms.Label()
-        Me.lblQl = New System.Windows.Forms.Label()
+        Me.lblQk = New System.Windows.Forms.Label()
         Me.lblG = New System.Windows.Forms.Label()
         Me.txbQkml = New System.Windows.Forms.TextBox()
         Me.txbQnml = New System.Windows.Forms.TextBox()
@@ -59,13 +59,13 @@ Partial Class FormMain
         Me.bttTensioniAcciaiof = New System.Windows.Forms.Button()
         Me.bttTensioniAcciaioqp = New System.Windows.Forms.Button()
         Me.lblVSLU = New System.Windows.Forms.Label()
-        Me.lmlMSLU = New System.Windows.Forms.Label()
+        Me.lblMSLU = New System.Windows.Forms.Label()
         Me.grbSezione = New System.Windows.Forms.GroupBox()
         Me.numCopriferro = New System.Windows.Forms.NumericUpDown()
         Me.numInterasse = New System.Windows.Forms.NumericUpDown()
         Me.lblInterasse = New System.Windows.Forms.Label()
         Me.numDiametro = New System.Windows.Forms.NumericUpDown()
-        Me.lblDiamentro = New System.Windows.Forms.Label()
+        Me.lblDiametro = New System.Windows.Forms.Label()
         Me.numAltezza = New System.Windows.Forms.NumericUpDown()
         Me.lblAltezza = New System.Windows.Forms.Label()
         Me.gpBMateriali = New System.Windows.Forms.GroupBox()
@@ -490,15 +490,15 @@ Partial Class FormMain
         Me.lblQn.Text = "Variabile Qn"
         Me.tltAiuto.SetToolTip(Me.lblQn, "Azione variabile della neve")
         '
-        'lblQl
+        'lblQk
         '
-        Me.lblQl.AutoSize = True
-        Me.lblQl.Location = New System.Drawing.Point(16, 50)
-        Me.lblQl.Name = "lblQl"
-        Me.lblQl.Size = New System.Drawing.Size(85, 17)
-        Me.lblQl.TabIndex = 11
-        Me.lblQl.Text = "Variabile Qk"
-        Me.tltAiuto.SetToolTip(Me.lblQl, "Azione variabile dovuta all'affollamento")
+        Me.lblQk.AutoSize = True
+        Me.lblQk.Location = New System.Drawing.Point(16, 50)
+        Me.lblQk.Name = "lblQk"
+        Me.lblQk.Size = New System.Drawing.Size(85, 17)
+        Me.lblQk.TabIndex = 11
+        Me.lblQk.Text = "Variabile Qk"
+        Me.tltAiuto.SetToolTip(Me.lblQk, "Azione variabile dovuta all'affollamento")
         '
         'lblG
         '
@@ -666,14 +666,14 @@ Partial Class FormMain
         Me.lblVSLU.TabIndex = 12
         Me.lblVSLU.Text = "Taglio SLU"
         '
-        'lmlMSLU
+        'lblMSLU
         '
-        Me.lmlMSLU.AutoSize = True
-        Me.lmlMSLU.Location = New System.Drawing.Point(16, 36)
-        Me.lmlMSLU.Name = "lmlMSLU"
-        Me.lmlMSLU.Size = New System.Drawing.Size(97, 17)
-        Me.lmlMSLU.TabIndex = 11
-        Me.lmlMSLU.Text = "Momento SLU"
+        Me.lblMSLU.AutoSize = True
+        Me.lblMSLU.Location = New System.Drawing.Point(16, 36)
+        Me.lblMSLU.Name = "lblMSLU"
+        Me.lblMSLU.Size = New System.Drawing.Size(97, 17)
+        Me.lblMSLU.TabIndex = 11
+        Me.lblMSLU.Text = "Momento SLU"
         '
         'grbSezione
         '
@@ -684,7 +684,7 @@ Partial Class FormMain
         Me.grbSezione.Controls.Add(Me.numInterasse)
         Me.grbSezione.Controls.Add(Me.lblInterasse)
         Me.grbSezione.Controls.Add(Me.numDiametro)
-        Me.grbSezione.Controls.Add(Me.lblDiamentro)
+        Me.grbSezione.Controls.Add(Me.lblDiametro)
         Me.grbSezione.Controls.Add(Me.numAltezza)
         Me.grbSezione.Controls.Add(Me.lblAltezza)
         Me.grbSezione.Location = New System.Drawing.Point(200, 439)
@@ -735,14 +735,14 @@ Partial Class FormMain
         Me.numDiametro.TabIndex = 3
         Me.numDiametro.Value = New Decimal(New Integer() {8, 0, 0, 0})
         '
-        'lblDiamentro
+        'lblDiametro
         '
-        Me.lblDiamentro.AutoSize = True
-        Me.lblDiamentro.Location = New System.Drawing.Point(24, 55)
-        Me.lblDiamentro.Name = "lblDiamentro"
-        Me.lblDiamentro.Size = New System.Drawing.Size(194, 17)
-        Me.lblDiamentro.TabIndex = 2
-        Me.lblDiamentro.Text = "Diametro delle armature [mm]"
+        Me.lblDiametro.AutoSize = True
+        Me.lblDiametro.Location = New System.Drawing.Point(24, 55)
+        Me.lblDiametro.Name = "lblDiametro"
+        Me.lblDiametro.Size = New System.Drawing.Size(194, 17)
+        Me.lblDiametro.TabIndex = 2
+        Me.lblDiametro.Text = "Diametro delle armature [mm]"
         '
         'numAltezza
         '
@@ -916,7 +916,7 @@ Partial Class FormMain
         Me.grbSchemaCarichi.Controls.Add(Me.lblGml)
         Me.grbSchemaCarichi.Controls.Add(Me.lblGmq)
         Me.grbSchemaCarichi.Controls.Add(Me.lblQn)
-        Me.grbSchemaCarichi.Controls.Add(Me.lblQl)
+        Me.grbSchemaCarichi.Controls.Add(Me.lblQk)
         Me.grbSchemaCarichi.Controls.Add(Me.lblG)
         Me.grbSchemaCarichi.Location = New System.Drawing.Point(576, 345)
         Me.grbSchemaCarichi.Name = "grbSchemaCarichi"
@@ -1040,7 +1040,7 @@ Partial Class FormMain
         Me.gpbVerifiche.Controls.Add(Me.lblRd)
         Me.gpbVerifiche.Controls.Add(Me.lblEd)
         Me.gpbVerifiche.Controls.Add(Me.lblVSLU)
-        Me.gpbVerifiche.Controls.Add(Me.lmlMSLU)
+        Me.gpbVerifiche.Controls.Add(Me.lblMSLU)
         Me.gpbVerifiche.Location = New System.Drawing.Point(576, 453)
         Me.gpbVerifiche.Name = "gpbVerifiche"
         Me.gpbVerifiche.Size = New System.Drawing.Size(399, 258)

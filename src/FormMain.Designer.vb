@@ -58,7 +58,7 @@ Partial Class FormMain
     Friend WithEvents numInterasse As System.Windows.Forms.NumericUpDown
     Friend WithEvents lblInterasse As System.Windows.Forms.Label
     Friend WithEvents numDiametro As System.Windows.Forms.NumericUpDown
-    Friend WithEvents lblDiamentro As System.Windows.Forms.Label
+    Friend WithEvents lblDiametro As System.Windows.Forms.Label
     Friend WithEvents numAltezza As System.Windows.Forms.NumericUpDown
     Friend WithEvents lblAltezza As System.Windows.Forms.Label
     Friend WithEvents numCopriferro As System.Windows.Forms.NumericUpDown
@@ -81,7 +81,7 @@ Partial Class FormMain
     Friend WithEvents bttAltezza As System.Windows.Forms.Button
     Friend WithEvents grbSchemaCarichi As System.Windows.Forms.GroupBox
     Friend WithEvents lblQn As System.Windows.Forms.Label
-    Friend WithEvents lblQl As System.Windows.Forms.Label
+    Friend WithEvents lblQk As System.Windows.Forms.Label
     Friend WithEvents lblG As System.Windows.Forms.Label
     Friend WithEvents bttCalcola As System.Windows.Forms.Button
     Friend WithEvents bttStampa As System.Windows.Forms.Button
@@ -110,7 +110,7 @@ Partial Class FormMain
     Friend WithEvents lblRd As System.Windows.Forms.Label
     Friend WithEvents lblEd As System.Windows.Forms.Label
     Friend WithEvents lblVSLU As System.Windows.Forms.Label
-    Friend WithEvents lmlMSLU As System.Windows.Forms.Label
+    Friend WithEvents lblMSLU As System.Windows.Forms.Label
     Friend WithEvents txbLambdaRd As System.Windows.Forms.TextBox
     Friend WithEvents txbLambdaEd As System.Windows.Forms.TextBox
     Friend WithEvents lblLambdaRd As System.Windows.Forms.Label
