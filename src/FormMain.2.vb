@@ -6,22 +6,22 @@ Partial Class FormMain
         'Variabili utili al calcolo 
         Dim primo, secondo As Double
         Dim bTentativo, areaTese, areaBarre As Double
-        Dim forzaCls, distFessure, involucro, bStaffaggio, EB, epsDiff, dTese, dComp As Double
+        Dim forzaCls, distFessure, altezzaUtile, bStaffaggio, EB, epsDiff, dTese, dComp As Double
         Dim classeCls, resTrazione As Double
         Dim gMl, gMq As Double
         Dim controllo As Integer
         Dim inerzia, bNeve, aux As Double
         Dim momentoTentativo As Object
-        Dim momentoEserc, deltaTens As Double
+        Dim momentoEserc, sforzoNormale As Double
         Dim equilibrio As Object
-        Dim cedev, rhoEff As Double
+        Dim rho, rhoEff As Double
         Dim psi0Var, psi1Var, psi2Var As Double
         Dim psi0Neve, psi1Neve, psi2Neve As Double
         Dim qkMl, qkMq, qnMl, qnMq As Double
         Dim caricoNeve As Double
-        Dim tensCls, sigmaSOperating, tensAcciaio As Double
+        Dim tensCls, sigmaCp, tensAcciaio As Double
         Dim Vrd1, Vrd As Double
-        Dim yComp, sigmaC, sigmaS As Double
+        Dim yComp, forzaTese, forzaComp As Double
 
         ' Any runtime error, such as an empty or non-numeric entry in a text box, jumps to Fine,
         ' which tells the user and ends the calculation there.
@@ -187,14 +187,14 @@ Partial Class FormMain
         '-----------------------------
 
         If rdbBalcone.Checked = True Then
-            deltaTens = -3
+            sforzoNormale = -3
         Else
-            deltaTens = 0
+            sforzoNormale = 0
         End If
 
         ' Converts the axial force from kN to N and divides by the area of a 1000 mm wide strip,
         ' giving MPa. For a 20 cm slab: -3000 / (1000 × 200) = -0.015.
-        sigmaSOperating = deltaTens * 1000 / (1000 * numAltezza.Value * 10)
+        sigmaCp = sforzoNormale * 1000 / (1000 * numAltezza.Value * 10)
 
         'scelta qualità del calcestruzzo 
 
@@ -233,7 +233,7 @@ Partial Class FormMain
 
         bStaffaggio = numCopriferro.Value + 1.5 * numDiametro.Value
         ' The effective depth in mm is the slab height minus cover plus 1.5 bar diameters.
-        involucro = numAltezza.Value * 10 - bStaffaggio
+        altezzaUtile = numAltezza.Value * 10 - bStaffaggio
 
         'area armature 
         areaBarre = (100 / numInterasse.Value) * (((numDiametro.Value / 2) ^ 2) * Math.PI)
@@ -242,9 +242,9 @@ Partial Class FormMain
         'Momento resistente della sezione
 
         yComp = -1
-        ' Raises the compressed depth in 1 mm steps until the axial resultant passes deltaTens.
-        ' The first pass divides by zero, and the Double infinity pushes both steel strains into
-        ' the saturated branch.
+        ' Raises the compressed depth in 1 mm steps until the axial resultant passes
+        ' sforzoNormale. The first pass divides by zero, and the Double infinity pushes both steel
+        ' strains into the saturated branch.
         Do
             yComp = yComp + 1
             'risultante forze di compressione
@@ -256,26 +256,26 @@ Partial Class FormMain
                 ' 391.304347826087 equals 450/1.15, so the linear branch meets the saturated
                 ' values exactly at the bounds and the steel law stays continuous.
                 Case Is < -0.1863354037267081
-                    sigmaS = -areaBarre * 450 / 1.15
+                    forzaComp = -areaBarre * 450 / 1.15
                 Case Is > 0.1863354037267081
-                    sigmaS = areaBarre * 450 / 1.15
+                    forzaComp = areaBarre * 450 / 1.15
                 Case Else
-                    sigmaS = areaBarre * 391.304347826087 * (dComp / 0.1863354037267081)
+                    forzaComp = areaBarre * 391.304347826087 * (dComp / 0.1863354037267081)
             End Select
             'braccio di leva dell'acciaio teso
-            dTese = 0.35 - (0.35 / yComp) * involucro
+            dTese = 0.35 - (0.35 / yComp) * altezzaUtile
             'tensioni acciaio teso 
             Select Case dTese
                 Case Is < -0.1863354037267081
-                    sigmaC = -areaTese * 450 / 1.15
+                    forzaTese = -areaTese * 450 / 1.15
                 Case Is > 0.1863354037267081
-                    sigmaC = areaTese * 450 / 1.15
+                    forzaTese = areaTese * 450 / 1.15
                 Case Else
-                    sigmaC = areaTese * 391.304347826087 * (dTese / 0.1863354037267081)
+                    forzaTese = areaTese * 391.304347826087 * (dTese / 0.1863354037267081)
             End Select
 
-            equilibrio = (forzaCls + sigmaS + sigmaC) / 1000
-        Loop While equilibrio <= deltaTens
+            equilibrio = (forzaCls + forzaComp + forzaTese) / 1000
+        Loop While equilibrio <= sforzoNormale
 
         'conferma 
 
@@ -288,53 +288,53 @@ Partial Class FormMain
             'calcolo tensioni acciaio compresso 
             Select Case dComp
                 Case Is < -0.1863354037267081
-                    sigmaS = -areaBarre * 450 / 1.15
+                    forzaComp = -areaBarre * 450 / 1.15
                 Case Is > 0.1863354037267081
-                    sigmaS = areaBarre * 450 / 1.15
+                    forzaComp = areaBarre * 450 / 1.15
                 Case Else
-                    sigmaS = areaBarre * 391.304347826087 * (dComp / 0.1863354037267081)
+                    forzaComp = areaBarre * 391.304347826087 * (dComp / 0.1863354037267081)
             End Select
             'braccio di leva dell'acciaio teso
-            dTese = 0.35 - (0.35 / yComp) * involucro
+            dTese = 0.35 - (0.35 / yComp) * altezzaUtile
             'tensioni acciaio teso 
             Select Case dTese
                 Case Is < -0.1863354037267081
-                    sigmaC = -areaTese * 450 / 1.15
+                    forzaTese = -areaTese * 450 / 1.15
                 Case Is > 0.1863354037267081
-                    sigmaC = areaTese * 450 / 1.15
+                    forzaTese = areaTese * 450 / 1.15
                 Case Else
-                    sigmaC = areaTese * 391.304347826087 * (dTese / 0.1863354037267081)
+                    forzaTese = areaTese * 391.304347826087 * (dTese / 0.1863354037267081)
             End Select
 
-            equilibrio = (forzaCls + sigmaS + sigmaC) / 1000
-        Loop While equilibrio >= deltaTens
+            equilibrio = (forzaCls + forzaComp + forzaTese) / 1000
+        Loop While equilibrio >= sforzoNormale
 
         ' Takes moments about the top edge, adds the axial force acting at mid-height, and
         ' converts N·mm to kN·m.
-        txbMSLURd.Text = (-(forzaCls * yComp / 2 + sigmaS * bStaffaggio + sigmaC * involucro) + deltaTens * numAltezza.Value * 10 / 2) / 10 ^ 6
+        txbMSLURd.Text = (-(forzaCls * yComp / 2 + forzaComp * bStaffaggio + forzaTese * altezzaUtile) + sforzoNormale * numAltezza.Value * 10 / 2) / 10 ^ 6
         '-------------
         'Taglio resistente della sezione
         '-------------------------
         'fattore di scala deduttivo 
 
-        aux = 1 + (200 / involucro) ^ 0.5
+        aux = 1 + (200 / altezzaUtile) ^ 0.5
         If aux > 2 Then aux = 2
         'percentuale di armatura longitudinale 
 
-        cedev = (areaBarre + areaTese) / (1000 * involucro)
-        If cedev > 0.02 Then cedev = 0.02
+        rho = (areaBarre + areaTese) / (1000 * altezzaUtile)
+        If rho > 0.02 Then rho = 0.02
 
         'resistenza del calcestruzzo
 
         Vrd1 = 0.035 * aux ^ 1.5 * classeCls ^ 0.5
         'contributo della pendenza delle bielle 
 
-        Vrd = 0.18 * aux * (100 * cedev * classeCls) ^ (1 / 3) / 1.5
+        Vrd = 0.18 * aux * (100 * rho * classeCls) ^ (1 / 3) / 1.5
         ' The reinforcement-based value cannot fall below the concrete-only minimum.
         If Vrd < Vrd1 Then Vrd = Vrd1
         'taglio ultimo da normativa 
 
-        Vrd = (Vrd + 0.15 * sigmaSOperating) * 1000 * involucro
+        Vrd = (Vrd + 0.15 * sigmaCp) * 1000 * altezzaUtile
 
         'trasformazione in kN
 
@@ -363,32 +363,32 @@ Partial Class FormMain
                     dComp = 0.35 - (0.35 / yComp) * bStaffaggio
                     Select Case dComp
                         Case Is < -0.1863354037267081
-                            sigmaS = -bTentativo * 450 / 1.15
+                            forzaComp = -bTentativo * 450 / 1.15
                         Case Is > 0.1863354037267081
-                            sigmaS = bTentativo * 450 / 1.15
+                            forzaComp = bTentativo * 450 / 1.15
                         Case Else
-                            sigmaS = bTentativo * 391.304347826087 * (dComp / 0.1863354037267081)
+                            forzaComp = bTentativo * 391.304347826087 * (dComp / 0.1863354037267081)
                     End Select
-                    dTese = 0.35 - (0.35 / yComp) * involucro
+                    dTese = 0.35 - (0.35 / yComp) * altezzaUtile
                     Select Case dTese
                         Case Is < -0.1863354037267081
-                            sigmaC = -bTentativo * 450 / 1.15
+                            forzaTese = -bTentativo * 450 / 1.15
                         Case Is > 0.1863354037267081
-                            sigmaC = bTentativo * 450 / 1.15
+                            forzaTese = bTentativo * 450 / 1.15
                         Case Else
-                            sigmaC = bTentativo * 391.304347826087 * (dTese / 0.1863354037267081)
+                            forzaTese = bTentativo * 391.304347826087 * (dTese / 0.1863354037267081)
                     End Select
-                    equilibrio = (forzaCls + sigmaS + sigmaC) / 1000
-                Loop While equilibrio <= deltaTens
-                momentoTentativo = (-(forzaCls * yComp / 2 + sigmaS * bStaffaggio + sigmaC * involucro) + deltaTens * numAltezza.Value * 10 / 2) / 10 ^ 6
+                    equilibrio = (forzaCls + forzaComp + forzaTese) / 1000
+                Loop While equilibrio <= sforzoNormale
+                momentoTentativo = (-(forzaCls * yComp / 2 + forzaComp * bStaffaggio + forzaTese * altezzaUtile) + sforzoNormale * numAltezza.Value * 10 / 2) / 10 ^ 6
             Loop While momentoTentativo >= txbMSLUEd.Text
         End If
 
         'snellezza resistente 
 
-        cedev = (areaBarre + areaTese) / (1000 * numAltezza.Value * 10)
+        rho = (areaBarre + areaTese) / (1000 * numAltezza.Value * 10)
         ' The slenderness limit grows as the provided area exceeds the required bTentativo.
-        txbLambdaRd.Text = 0.4 * (11 + 0.0015 * classeCls / cedev) * (500 * areaTese / (450 * bTentativo))
+        txbLambdaRd.Text = 0.4 * (11 + 0.0015 * classeCls / rho) * (500 * areaTese / (450 * bTentativo))
 
         Select Case cmbAmbiente.SelectedItem
             Case "Ordinario"
