@@ -93,7 +93,7 @@ Fine:
         ' Inserire figura base & sezione
         Dim a As Integer, b As PdfContentByte, x As Integer, y As Integer
         Dim altezza As Integer
-        Dim planStep As Single
+        Dim scala As Single
 
         ' These values are PDF points with the origin at the bottom left. The section square is
         ' 250 pt wide, spanning x 298 to 548 and y 450 to 700.
@@ -102,7 +102,7 @@ Fine:
         x = 298
         y = 700 - altezza
         ' Scales the 100 cm strip width onto the square: 250 / 100 = 2.5 pt per cm.
-        planStep = a / 100
+        scala = a / 100
 
         b = writer.DirectContent
         b.SetLineWidth(1)
@@ -122,31 +122,31 @@ Fine:
         b.Stroke()
 
         'disposizioe armatura
-        Dim iFirs As Integer = 0
+        Dim iFirst As Integer = 0
         Dim I As Integer
 
         ' Counts the bar positions 0, s, 2s, ... up to 100, giving Int(100 / s) + 1 positions.
         ' numInterasse must round to a positive integer, because a step of 0 never ends this loop.
         For I = 0 To 100 Step CInt(numInterasse.Value)
-            iFirs = iFirs + 1
+            iFirst = iFirst + 1
         Next
         ' Centres the group by splitting the leftover width equally. For s = 15 there are 7
         ' positions, the leftover is 100 - 90 = 10, so bars sit at 5, 20, ..., 95. For s = 19 the
         ' leftover is 5, and CInt rounds 2.5 to 2.
-        iFirs = CInt((100 - numInterasse.Value * (iFirs - 1)) / 2)
+        iFirst = CInt((100 - numInterasse.Value * (iFirst - 1)) / 2)
         ' When s divides 100 there is no leftover, so the first bar shifts to s/2. For s = 20 the
         ' bars sit at 10, 30, 50, 70, 90, which is one fewer than counted.
-        If iFirs = 0 Then iFirs = CInt(numInterasse.Value / 2)
+        If iFirst = 0 Then iFirst = CInt(numInterasse.Value / 2)
 
         ' Each bar is drawn twice, once on the upper line and once on the lower one. Each circle
         ' is moved inward by the cover converted from mm to cm, with radius diameter / 20. For
         ' example, cover 30 mm and Ø12 give 3 pt and 0.6 pt.
-        For I = iFirs To 100 Step CInt(numInterasse.Value)
+        For I = iFirst To 100 Step CInt(numInterasse.Value)
             'cerchio 1
-            b.Circle(x + I * planStep, y + altezza / 2 + numAltezza.Value / 2 - numCopriferro.Value / 10, CSng(numDiametro.Value / 10 / 2))
+            b.Circle(x + I * scala, y + altezza / 2 + numAltezza.Value / 2 - numCopriferro.Value / 10, CSng(numDiametro.Value / 10 / 2))
             b.Stroke()
             'cerchio 2
-            b.Circle(x + I * planStep, y + altezza / 2 - numAltezza.Value / 2 + numCopriferro.Value / 10, CSng(numDiametro.Value / 10 / 2))
+            b.Circle(x + I * scala, y + altezza / 2 - numAltezza.Value / 2 + numCopriferro.Value / 10, CSng(numDiametro.Value / 10 / 2))
             b.Stroke()
         Next
         '---------- Fine Disegno sezione -----------
@@ -265,7 +265,7 @@ Fine:
 
 #End Region
 
-        ' 10: close the document
+        ' close the document
         stampato.Close()
         uscita.Close()
 

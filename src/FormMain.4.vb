@@ -7,17 +7,17 @@ Partial Class FormMain
         ' The text box values convert to Double through the current culture, so the decimal
         ' separator follows the system settings. Empty or non-numeric text throws here and the
         ' message never appears.
-        Dim fyk As Double = txbTensioneAcciaiof.Text
+        Dim tensAcciaio As Double = txbTensioneAcciaiof.Text
         Dim dFess As Double = txbFessurefRd.Text
         ' Only the exact values 0.4, 0.3 and 0.2 match. Any other crack width skips every table,
         ' so both results keep their Integer default of 0 and the message shows 0 mm and 0 cm.
         Select Case dFess
             Case 0.4
                 ' The cases are tried from the top, so the first upper bound that holds wins. For
-                ' example, fyk = 250 fails 160, 200 and 240 and stops at 280, giving 16 mm and 20
-                ' cm. Negative values land in the first row. The bounds must stay in ascending
-                ' order.
-                Select Case fyk
+                ' example, tensAcciaio = 250 fails 160, 200 and 240 and stops at 280, giving 16 mm
+                ' and 20 cm. Negative values land in the first row. The bounds must stay in
+                ' ascending order.
+                Select Case tensAcciaio
                     Case Is <= 160
                         dMaxf = 40 'mm
                         sMaxf = 30 'cm
@@ -43,7 +43,7 @@ Partial Class FormMain
                         sMaxf = 0 'cm
                 End Select
             Case 0.3
-                Select Case fyk
+                Select Case tensAcciaio
                     Case Is <= 160
                         dMaxf = 32 'mm
                         sMaxf = 30 'cm
@@ -67,7 +67,7 @@ Partial Class FormMain
                         sMaxf = 0 'cm
                 End Select
             Case 0.2
-                Select Case fyk
+                Select Case tensAcciaio
                     Case Is <= 160
                         dMaxf = 25 'mm
                         sMaxf = 20 'cm
@@ -109,13 +109,13 @@ Partial Class FormMain
     Private Sub bttTensioniAcciaioqp_Click(sender As Object, e As EventArgs) Handles bttTensioniAcciaioqp.Click
 
         Dim dMaxqp, sMaxqp As Integer
-        Dim fyk As Double = txbTensioneAcciaioqp.Text
+        Dim tensAcciaio As Double = txbTensioneAcciaioqp.Text
         Dim dFess As Double = txbFessureqpRd.Text
         ' As with the frequent loads, a crack width other than exactly 0.4, 0.3 or 0.2 falls
         ' through and shows 0 mm and 0 cm.
         Select Case dFess
             Case 0.4
-                Select Case fyk
+                Select Case tensAcciaio
                     Case Is <= 160
                         dMaxqp = 40 'mm
                         sMaxqp = 30 'cm
@@ -139,7 +139,7 @@ Partial Class FormMain
                         sMaxqp = 0 'cm
                 End Select
             Case 0.3
-                Select Case fyk
+                Select Case tensAcciaio
                     Case Is <= 160
                         dMaxqp = 32 'mm
                         sMaxqp = 30 'cm
@@ -163,7 +163,7 @@ Partial Class FormMain
                         sMaxqp = 0 'cm
                 End Select
             Case 0.2
-                Select Case fyk
+                Select Case tensAcciaio
                     Case Is <= 160
                         dMaxqp = 25 'mm
                         sMaxqp = 20 'cm
